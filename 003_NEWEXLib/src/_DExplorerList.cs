@@ -1,0 +1,31 @@
+namespace NEWEXLib {
+    
+    
+    /// <summary>
+    /// Callers bind by DispId through IDispatch, so the GUID and each DispId must match the
+    /// control's type library, while member order does not matter. 4112 is 0x1000 | 0x10:
+    /// dispatchable and hidden.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImportAttribute()]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.GuidAttribute("05B9F8C9-05D2-11D1-A081-444553540000")]
+    public interface _DExplorerList
+    {
+        
+        [System.Runtime.InteropServices.DispIdAttribute(11)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        void RefreshList(bool bPaint);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(12)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        void CreateDir();
+        
+        /// <summary>
+        /// -552 is the standard OLE DispId for the about box.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(-552)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        void AboutBox();
+    }
+}

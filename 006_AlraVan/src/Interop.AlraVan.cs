@@ -1,0 +1,250 @@
+using System.Runtime.InteropServices;
+
+namespace AlraVan
+{
+    /// <summary>
+    /// ClassInterfaceType.None gives this class no class interface of its own, so COM callers reach
+    /// it only through the event interface it implements.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None)]
+    internal sealed class _DMMJBRadBtnEvents_SinkHelper : _DMMJBRadBtnEvents
+    {
+        /// <summary>
+        /// Public so the owning wrapper can attach or detach the handler directly; a single
+        /// delegate field, so it holds whatever combination was assigned last.
+        /// </summary>
+        public _DMMJBRadBtnEvents_LBClickEventHandler m_LBClickDelegate;
+        /// <summary>
+        /// Stays 0 until something outside this class stores a value here; the constructor sets no
+        /// other value.
+        /// </summary>
+        public int m_dwCookie;
+        public int LBClick(int a)
+        {
+            int result;
+            // With no handler attached, the click still returns 0 to the control rather than
+            // failing, so the control can raise events before anything subscribes.
+            if (this.m_LBClickDelegate != null)
+            {
+                result = this.m_LBClickDelegate(a);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        internal _DMMJBRadBtnEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_LBClickDelegate = null;
+        }
+    }
+
+    [ClassInterface(ClassInterfaceType.None)]
+    internal sealed class _DMMJBTextBtnEvents_SinkHelper : _DMMJBTextBtnEvents
+    {
+        public _DMMJBTextBtnEvents_LBClickEventHandler m_LBClickDelegate;
+        public int m_dwCookie;
+        /// <summary>
+        /// The text button passes a short where the radio and push buttons pass an int, so the
+        /// handler type here differs from theirs.
+        /// </summary>
+        public int LBClick(short a)
+        {
+            int result;
+            if (this.m_LBClickDelegate != null)
+            {
+                result = this.m_LBClickDelegate(a);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        internal _DMMJBTextBtnEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_LBClickDelegate = null;
+        }
+    }
+
+    /// <summary>
+    /// Every slider event carries two shorts, and each has its own delegate, so attaching one
+    /// handler leaves the other three events returning 0.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None)]
+    internal sealed class _DMMJBSliderEvents_SinkHelper : _DMMJBSliderEvents
+    {
+        public _DMMJBSliderEvents_MouseMoveEventHandler m_MouseMoveDelegate;
+        public _DMMJBSliderEvents_MouseUpEventHandler m_MouseUpDelegate;
+        public _DMMJBSliderEvents_MouseDownEventHandler m_MouseDownDelegate;
+        public _DMMJBSliderEvents_ClickLevelEventHandler m_ClickLevelDelegate;
+        public int m_dwCookie;
+        /// <summary>
+        /// Called for each movement over the slider, so the handler runs on the control's event
+        /// path and its return value goes straight back to the control.
+        /// </summary>
+        public int MouseMove(short a, short b)
+        {
+            int result;
+            if (this.m_MouseMoveDelegate != null)
+            {
+                result = this.m_MouseMoveDelegate(a, b);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        public int MouseUp(short a, short b)
+        {
+            int result;
+            if (this.m_MouseUpDelegate != null)
+            {
+                result = this.m_MouseUpDelegate(a, b);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        public int MouseDown(short a, short b)
+        {
+            int result;
+            if (this.m_MouseDownDelegate != null)
+            {
+                result = this.m_MouseDownDelegate(a, b);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        public int ClickLevel(short a, short b)
+        {
+            int result;
+            if (this.m_ClickLevelDelegate != null)
+            {
+                result = this.m_ClickLevelDelegate(a, b);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        internal _DMMJBSliderEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_MouseMoveDelegate = null;
+            this.m_MouseUpDelegate = null;
+            this.m_MouseDownDelegate = null;
+            this.m_ClickLevelDelegate = null;
+        }
+    }
+
+    /// <summary>
+    /// Push buttons raise two separate click events; a handler on one does not receive the other,
+    /// and the unhandled one returns 0.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None)]
+    internal sealed class _DMMJBPushBtnEvents_SinkHelper : _DMMJBPushBtnEvents
+    {
+        public _DMMJBPushBtnEvents_LBClickWithStateInfoEventHandler m_LBClickWithStateInfoDelegate;
+        public _DMMJBPushBtnEvents_LBClickEventHandler m_LBClickDelegate;
+        public int m_dwCookie;
+        /// <summary>
+        /// The extra short argument is passed through unchanged alongside the int.
+        /// </summary>
+        public int LBClickWithStateInfo(int a, short b)
+        {
+            int result;
+            if (this.m_LBClickWithStateInfoDelegate != null)
+            {
+                result = this.m_LBClickWithStateInfoDelegate(a, b);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        public int LBClick(int a)
+        {
+            int result;
+            if (this.m_LBClickDelegate != null)
+            {
+                result = this.m_LBClickDelegate(a);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        internal _DMMJBPushBtnEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_LBClickWithStateInfoDelegate = null;
+            this.m_LBClickDelegate = null;
+        }
+    }
+
+    /// <summary>
+    /// A double click is its own event here, with its own delegate, separate from LBClick.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None)]
+    internal sealed class _DMMJBLabelEvents_SinkHelper : _DMMJBLabelEvents
+    {
+        public _DMMJBLabelEvents_LBClickEventHandler m_LBClickDelegate;
+        public _DMMJBLabelEvents_DoubleClickEventHandler m_DoubleClickDelegate;
+        public int m_dwCookie;
+        public int LBClick(short a)
+        {
+            int result;
+            if (this.m_LBClickDelegate != null)
+            {
+                result = this.m_LBClickDelegate(a);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        public int DoubleClick(short a)
+        {
+            int result;
+            if (this.m_DoubleClickDelegate != null)
+            {
+                result = this.m_DoubleClickDelegate(a);
+            }
+            else
+            {
+                result = 0;
+            }
+            return result;
+        }
+
+        internal _DMMJBLabelEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_LBClickDelegate = null;
+            this.m_DoubleClickDelegate = null;
+        }
+    }
+}
