@@ -35,5 +35,15 @@ namespace NEWEXLib {
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.PreserveSigAttribute()]
         public virtual extern void AboutBox();
+
+        public virtual extern event _DExplorerTreeEvents_OnDirChangedEventHandler OnDirChanged;
+
+        public virtual extern event _DExplorerTreeEvents_TreeDataChangedEventHandler TreeDataChanged;
+
+        public virtual extern event _DExplorerTreeEvents_MouseDownEventHandler MouseDown;
+
+        public virtual extern event _DExplorerTreeEvents_MouseUpEventHandler MouseUp;
+
+        public virtual extern event _DExplorerTreeEvents_KeyPressEventHandler KeyPress;
     }
 }

@@ -65,3 +65,24 @@ namespace NEWEXLib {
         void KeyPress(ref short KeyAscii);
     }
 }
+namespace NEWEXLib {
+    
+    
+    /// <summary>
+    /// The tree's events as .NET events, one for each _DExplorerTreeEvents_... delegate.
+    /// </summary>
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
+    [System.Runtime.InteropServices.ComVisibleAttribute(false)]
+    public interface _DExplorerTreeEvents_Event {
+        
+        event _DExplorerTreeEvents_OnDirChangedEventHandler OnDirChanged;
+        
+        event _DExplorerTreeEvents_TreeDataChangedEventHandler TreeDataChanged;
+        
+        event _DExplorerTreeEvents_MouseDownEventHandler MouseDown;
+        
+        event _DExplorerTreeEvents_MouseUpEventHandler MouseUp;
+        
+        event _DExplorerTreeEvents_KeyPressEventHandler KeyPress;
+    }
+}

@@ -16,6 +16,26 @@ namespace AlraVan {
     public class QUABEVORadBtnClass : _DMMJBRadBtn, QUABEVORadBtn, _DMMJBRadBtnEvents_Event {
         
         /// <summary>
+        /// Number of buttons in the group and the button that is checked; DispIds 1 and 2, as on
+        /// _DMMJBRadBtn.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        public virtual extern short NumBtns { [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(2)]
+        public virtual extern short CheckButton { [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        public virtual extern int get_Bottom(short nCurrBtn);
+        
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        public virtual extern void set_Bottom(short nCurrBtn, int p1);
+        
+        public virtual extern event _DMMJBRadBtnEvents_LBClickEventHandler LBClick;
+        
+        /// <summary>
         /// Every getter in this class takes the index of a button within the group, so one control
         /// object serves all its buttons. The getter and setter below share DispId 4 because COM
         /// dispatch tells property get from property put by the invoke kind, not by the id. If one
@@ -146,6 +166,14 @@ namespace AlraVan {
     [System.Runtime.InteropServices.GuidAttribute("23AA6EBC-86AA-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public class QUABEVOSliderClass : _DMMJBSlider, QUABEVOSlider, _DMMJBSliderEvents_Event {
+        
+        public virtual extern event _DMMJBSliderEvents_MouseMoveEventHandler MouseMove;
+        
+        public virtual extern event _DMMJBSliderEvents_MouseUpEventHandler MouseUp;
+        
+        public virtual extern event _DMMJBSliderEvents_MouseDownEventHandler MouseDown;
+        
+        public virtual extern event _DMMJBSliderEvents_ClickLevelEventHandler ClickLevel;
         
         /// <summary>
         /// Knob size is an indexed property whose index parameter is named width. The getter and
@@ -347,6 +375,24 @@ namespace AlraVan {
     [System.Runtime.InteropServices.GuidAttribute("6B58B5DE-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBRadBtn {
+        
+        /// <summary>
+        /// The group's button count and its checked button; the bottom edge of one button has
+        /// DispId 3, before Left.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        short NumBtns { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(2)]
+        short CheckButton { get; set; }
+        
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        int get_Bottom(short nCurrBtn);
+        
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        void set_Bottom(short nCurrBtn, int p1);
         
         /// <summary>
         /// Dispatch-only interface for the radio button group. TypeLibType 4112 is dispatchable
