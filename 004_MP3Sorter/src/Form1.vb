@@ -167,15 +167,15 @@ Public Class Form1
         End If
 
         ' Moves the entry to the top, so that saving the first five keeps the most recent.
-        If ComboBox1.Items.Contains(ComboBox1.Text) Then
-            ComboBox1.Items.Remove(ComboBox1.Text)
+        If ComboBox1.Items.Contains(Dir_In) Then
+            ComboBox1.Items.Remove(Dir_In)
         End If
         ComboBox1.Items.Insert(0, Dir_In)
         ComboBox1.Text = Dir_In
 
 
-        If ComboBox2.Items.Contains(ComboBox2.Text) Then
-            ComboBox2.Items.Remove(ComboBox2.Text)
+        If ComboBox2.Items.Contains(Dir_Out) Then
+            ComboBox2.Items.Remove(Dir_Out)
         End If
         ComboBox2.Items.Insert(0, Dir_Out)
         ComboBox2.Text = Dir_Out

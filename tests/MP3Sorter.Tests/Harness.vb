@@ -43,7 +43,8 @@ End Class
 ''' <summary>
 ''' Answers the modal windows that a job opens, in turn, from a timer on the test's own thread: a
 ''' message box with the button named, a folder or file dialog with the path to choose ("" cancels).
-''' Texts holds what each window showed; a window past the replies is closed and still recorded.
+''' Texts holds what each window showed; a window past the replies, or without the
+''' button named, is closed and still recorded.
 ''' </summary>
 Public Class Answers
     Implements IDisposable
@@ -61,22 +62,21 @@ Public Class Answers
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         Dim Shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f IsNot Last)
         If Shown Is Nothing Then Exit Sub
-        Last = Shown
         Dim Message = Shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Texts.Add(Shown.Text & If(Message Is Nothing, "", ": " & CStr(Message.GetValue(Shown))))
-        If Texts.Count > Replies.Length Then
-            Shown.Close()
-            Exit Sub
-        End If
-        Dim Reply = Replies(Texts.Count - 1)
-        If Message Is Nothing Then
+        Dim Reply = If(Texts.Count < Replies.Length, Replies(Texts.Count), Nothing)
+        If Message Is Nothing And Reply IsNot Nothing Then
             For Each Field As Control In Shown.Controls
                 If Field.GetType().Name = "FolderBrowserTreeView" Then Field.GetType().GetProperty("SelectedPath").SetValue(Field, Reply)
                 If Field.GetType() Is GetType(ComboBox) AndAlso Field.Text = "" Then Field.Text = Reply
             Next
             Reply = If(Reply = "", "Cancel", If(Shown.Text = "Open", "Open", "OK"))
         End If
-        Shown.Controls.OfType(Of Button)().First(Function(b) b.Text = Reply).PerformClick()
+        Dim Target = Shown.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = Reply)
+        ' A window whose buttons are not there yet is answered on a later tick.
+        If Not Shown.Controls.OfType(Of Button)().Any() Then Exit Sub
+        Last = Shown
+        Texts.Add(Shown.Text & If(Message Is Nothing, "", ": " & CStr(Message.GetValue(Shown))))
+        If Target Is Nothing Then Shown.Close() Else Target.PerformClick()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
