@@ -67,7 +67,7 @@ Public Class Answers
         If Message Is Nothing And Reply IsNot Nothing Then
             For Each Field As Control In Shown.Controls
                 If Field.GetType().Name = "FolderBrowserTreeView" Then Field.GetType().GetProperty("SelectedPath").SetValue(Field, Reply)
-                If Field.GetType() Is GetType(ComboBox) AndAlso Field.Text = "" Then Field.Text = Reply
+                If Field.GetType() Is GetType(ComboBox) AndAlso CType(Field, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Field.Text = Reply
             Next
             Reply = If(Reply = "", "Cancel", If(Shown.Text = "Open", "Open", "OK"))
         End If
