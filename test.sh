@@ -7,4 +7,5 @@ dotnet build MP3Sorter.sln
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: *//')
 export HOME=$(mktemp -d) MONO_IOMAP=all
 xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-    tests/MP3Sorter.Tests/bin/Debug/net48/MP3Sorter.Tests.exe -noappdomain -noshadow -parallel none
+    tests/MP3Sorter.Tests/bin/Debug/net48/MP3Sorter.Tests.exe tests/Interop.Tests/bin/Debug/net48/Interop.Tests.dll \
+    -noappdomain -noshadow -parallel none
