@@ -413,7 +413,32 @@ namespace AlraVan
 namespace AlraVan
 {
     using System;
-    using System.Threading;
+    using System.Collections;
+    using System.Runtime.InteropServices;
+
+    internal static class EventProviderCleanup
+    {
+        /// <summary>
+        /// Unadvises every sink helper still advised, by the cookie that each holds. Called from a
+        /// provider's Finalize under its lock; like a finalizer, it never throws.
+        /// </summary>
+        internal static void Unadvise(UCOMIConnectionPoint point, ArrayList helpers, Func<object, int> cookie)
+        {
+            try
+            {
+                if (point != null)
+                {
+                    foreach (object helper in helpers)
+                    {
+                        point.Unadvise(cookie(helper));
+                    }
+                }
+            }
+            catch (Exception)
+            {
+            }
+        }
+    }
 
     internal sealed partial class _DMMJBRadBtnEvents_EventProvider
     {
@@ -423,28 +448,11 @@ namespace AlraVan
             remove { this.remove_LBClick(value); }
         }
 
-        /// <summary>
-        /// Unadvises every sink helper still advised. Dispose calls it; it never throws.
-        /// </summary>
         public void Finalize()
         {
-            Monitor.Enter(this);
-            try
+            lock (this)
             {
-                if (this.m_ConnectionPoint != null)
-                {
-                    foreach (_DMMJBRadBtnEvents_SinkHelper helper in this.m_aEventSinkHelpers)
-                    {
-                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                }
-            }
-            catch (Exception)
-            {
-            }
-            finally
-            {
-                Monitor.Exit(this);
+                EventProviderCleanup.Unadvise(this.m_ConnectionPoint, this.m_aEventSinkHelpers, helper => ((_DMMJBRadBtnEvents_SinkHelper)helper).m_dwCookie);
             }
         }
     }
@@ -457,28 +465,11 @@ namespace AlraVan
             remove { this.remove_LBClick(value); }
         }
 
-        /// <summary>
-        /// Unadvises every sink helper still advised. Dispose calls it; it never throws.
-        /// </summary>
         public void Finalize()
         {
-            Monitor.Enter(this);
-            try
+            lock (this)
             {
-                if (this.m_ConnectionPoint != null)
-                {
-                    foreach (_DMMJBTextBtnEvents_SinkHelper helper in this.m_aEventSinkHelpers)
-                    {
-                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                }
-            }
-            catch (Exception)
-            {
-            }
-            finally
-            {
-                Monitor.Exit(this);
+                EventProviderCleanup.Unadvise(this.m_ConnectionPoint, this.m_aEventSinkHelpers, helper => ((_DMMJBTextBtnEvents_SinkHelper)helper).m_dwCookie);
             }
         }
     }
@@ -509,28 +500,11 @@ namespace AlraVan
             remove { this.remove_ClickLevel(value); }
         }
 
-        /// <summary>
-        /// Unadvises every sink helper still advised. Dispose calls it; it never throws.
-        /// </summary>
         public void Finalize()
         {
-            Monitor.Enter(this);
-            try
+            lock (this)
             {
-                if (this.m_ConnectionPoint != null)
-                {
-                    foreach (_DMMJBSliderEvents_SinkHelper helper in this.m_aEventSinkHelpers)
-                    {
-                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                }
-            }
-            catch (Exception)
-            {
-            }
-            finally
-            {
-                Monitor.Exit(this);
+                EventProviderCleanup.Unadvise(this.m_ConnectionPoint, this.m_aEventSinkHelpers, helper => ((_DMMJBSliderEvents_SinkHelper)helper).m_dwCookie);
             }
         }
     }
@@ -549,28 +523,11 @@ namespace AlraVan
             remove { this.remove_LBClick(value); }
         }
 
-        /// <summary>
-        /// Unadvises every sink helper still advised. Dispose calls it; it never throws.
-        /// </summary>
         public void Finalize()
         {
-            Monitor.Enter(this);
-            try
+            lock (this)
             {
-                if (this.m_ConnectionPoint != null)
-                {
-                    foreach (_DMMJBPushBtnEvents_SinkHelper helper in this.m_aEventSinkHelpers)
-                    {
-                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                }
-            }
-            catch (Exception)
-            {
-            }
-            finally
-            {
-                Monitor.Exit(this);
+                EventProviderCleanup.Unadvise(this.m_ConnectionPoint, this.m_aEventSinkHelpers, helper => ((_DMMJBPushBtnEvents_SinkHelper)helper).m_dwCookie);
             }
         }
     }
@@ -589,28 +546,11 @@ namespace AlraVan
             remove { this.remove_DoubleClick(value); }
         }
 
-        /// <summary>
-        /// Unadvises every sink helper still advised. Dispose calls it; it never throws.
-        /// </summary>
         public void Finalize()
         {
-            Monitor.Enter(this);
-            try
+            lock (this)
             {
-                if (this.m_ConnectionPoint != null)
-                {
-                    foreach (_DMMJBLabelEvents_SinkHelper helper in this.m_aEventSinkHelpers)
-                    {
-                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    }
-                }
-            }
-            catch (Exception)
-            {
-            }
-            finally
-            {
-                Monitor.Exit(this);
+                EventProviderCleanup.Unadvise(this.m_ConnectionPoint, this.m_aEventSinkHelpers, helper => ((_DMMJBLabelEvents_SinkHelper)helper).m_dwCookie);
             }
         }
     }
