@@ -198,8 +198,8 @@ Public Class Form1
                 While FileName <> "" ' Start the loop.
                     FileAttr = GetAttr(subdir & FileName)
                     ' Only these exact attribute sets count as folders, so hidden or system
-                    ' folders are never descended into.
-                    If FileAttr = vbDirectory Or FileAttr = (vbDirectory + vbArchive) Or FileAttr = (vbDirectory + vbReadOnly) Then
+                    ' folders are never descended into. "." and ".." are not queued again.
+                    If FileName <> "." And FileName <> ".." And (FileAttr = vbDirectory Or FileAttr = (vbDirectory + vbArchive) Or FileAttr = (vbDirectory + vbReadOnly)) Then
                         icount = icount + 1
                         MSubDir = MSubDir + 1 ' Increment variable.
                         ' Dir_In is reused here as scratch. It is reassigned for each folder in
@@ -262,6 +262,9 @@ Public Class Form1
                     SetAttr(subdir, vbNormal)
                     StillDirs = Dir(subdir, vbNormal)
                     If StillDirs = "" Then StillDirs = Dir(subdir, vbDirectory)
+                    Do While StillDirs = "." Or StillDirs = ".."
+                        StillDirs = Dir()
+                    Loop
                     If StillDirs = "" Then StillDirs = Dir(subdir, vbHidden)
                     If StillDirs = "" Then
                         System.IO.Directory.Delete(subdir)
@@ -431,15 +434,15 @@ Public Class Form1
                             System.IO.File.Copy(SorceFile, Dest & CurrentItem)
                         End If
                     End If
-                    Dim JS As Single
-                    JS = JS + 1
-                    If JS = Jump Then
-                        JS = 0
-                        ProgressBar1.PerformStep()
-                        ProgressBar1.Update()
-                    End If
 
                 End If
+            End If
+            Dim JS As Single
+            JS = JS + 1
+            If JS = Jump Then
+                JS = 0
+                ProgressBar1.PerformStep()
+                ProgressBar1.Update()
             End If
         Next Files
     End Sub
@@ -626,41 +629,44 @@ Public Class Form1
         Dim Path As String = ""    'Current path of the file Filename Is in Such as:E:\MP3\Electronic\Massive Attack\
         ' Used as typed. Btn_2 adds the trailing backslash, but a typed path needs one too.
         Dim Dest As String = CB_Dest.Text    'Destination of the file Such as:E:\MP3\Electronic\Massive Attack\
-        FileOpen(1, FileIn.Text, OpenMode.Input)
-        Do While Not EOF(1)
-            Checking = LineInput(1)
-            ' Lines starting with # are M3U directives and are skipped.
-            If Checking.StartsWith("#") = False Then
-                ' The last piece after splitting on "\" is the file name. Path below keeps its
-                ' trailing backslash.
-                Values = Checking.Split("\"c)    'Breaks the values by going over to the \
-                i = Values.GetUpperBound(0)    'Finds the nuber of vals - 1
-                Filename = Values(i)
-                Path = Strings.Left(Checking, Len(Checking) - Len(Filename))
-                ' Entries without a drive letter get the playlist's drive prefixed. Example:
-                ' "Music\A - B.mp3" in a playlist on E: becomes "E:\Music\A - B.mp3", resolved
-                ' against the drive root, not the playlist's folder.
-                If InStr(Path, ":") <> 2 Then
-                    Path = Strings.Left(FileIn.Text, 2) & "\" & Path
-                End If
-                If IO.File.Exists(Path & Filename) = True Then
-                    ' Existing destination files are skipped, never overwritten.
-                    If Not System.IO.File.Exists(Dest & Filename) = True Then
-                        If RB_Copy.Checked = Defaultt Then
-                            StatusBarPanel2.Text = "Coping: " & Filename
-                            System.IO.File.Copy(Path & Filename, Dest & Filename)
-                        Else
-                            StatusBarPanel2.Text = "Moving: " & Filename
-                            System.IO.File.Move(Path & Filename, Dest & Filename)
+        Try
+            FileOpen(1, FileIn.Text, OpenMode.Input)
+            Do While Not EOF(1)
+                Checking = LineInput(1)
+                ' Lines starting with # are M3U directives and are skipped.
+                If Checking.StartsWith("#") = False Then
+                    ' The last piece after splitting on "\" is the file name. Path below keeps its
+                    ' trailing backslash.
+                    Values = Checking.Split("\"c)    'Breaks the values by going over to the \
+                    i = Values.GetUpperBound(0)    'Finds the nuber of vals - 1
+                    Filename = Values(i)
+                    Path = Strings.Left(Checking, Len(Checking) - Len(Filename))
+                    ' Entries without a drive letter get the playlist's drive prefixed. Example:
+                    ' "Music\A - B.mp3" in a playlist on E: becomes "E:\Music\A - B.mp3", resolved
+                    ' against the drive root, not the playlist's folder.
+                    If InStr(Path, ":") <> 2 Then
+                        Path = Strings.Left(FileIn.Text, 2) & "\" & Path
+                    End If
+                    If IO.File.Exists(Path & Filename) = True Then
+                        ' Existing destination files are skipped, never overwritten.
+                        If Not System.IO.File.Exists(Dest & Filename) = True Then
+                            If RB_Copy.Checked = Defaultt Then
+                                StatusBarPanel2.Text = "Coping: " & Filename
+                                System.IO.File.Copy(Path & Filename, Dest & Filename)
+                            Else
+                                StatusBarPanel2.Text = "Moving: " & Filename
+                                System.IO.File.Move(Path & Filename, Dest & Filename)
+                            End If
                         End If
                     End If
                 End If
-            End If
-            ' Counts every line read, including directives and skipped tracks.
-            StatusBarPanel1.Text = CStr(Val(StatusBarPanel1.Text) + 1)
-        Loop
-        FileClose(1)
-        Btn_Run.Enabled = True
+                ' Counts every line read, including directives and skipped tracks.
+                StatusBarPanel1.Text = CStr(Val(StatusBarPanel1.Text) + 1)
+            Loop
+        Finally
+            FileClose(1)
+            Btn_Run.Enabled = True
+        End Try
     End Sub
 
     Private Sub Btn_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_1.Click
