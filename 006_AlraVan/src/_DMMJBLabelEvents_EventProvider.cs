@@ -62,7 +62,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBLabelEvents_SinkHelper helper = (_DMMJBLabelEvents_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -116,7 +116,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBLabelEvents_SinkHelper helper = (_DMMJBLabelEvents_SinkHelper) this.m_aEventSinkHelpers[i];

@@ -63,7 +63,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBPushBtnEvents_SinkHelper helper = (_DMMJBPushBtnEvents_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -119,7 +119,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBPushBtnEvents_SinkHelper helper = (_DMMJBPushBtnEvents_SinkHelper) this.m_aEventSinkHelpers[i];

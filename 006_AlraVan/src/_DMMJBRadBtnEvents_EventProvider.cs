@@ -60,7 +60,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBRadBtnEvents_SinkHelper helper = (_DMMJBRadBtnEvents_SinkHelper) this.m_aEventSinkHelpers[i];

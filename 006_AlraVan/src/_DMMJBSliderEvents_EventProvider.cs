@@ -64,7 +64,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBSliderEvents_SinkHelper helper = (_DMMJBSliderEvents_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -120,7 +120,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBSliderEvents_SinkHelper helper = (_DMMJBSliderEvents_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -173,7 +173,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBSliderEvents_SinkHelper helper = (_DMMJBSliderEvents_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -224,7 +224,7 @@ namespace AlraVan
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBSliderEvents_SinkHelper helper = (_DMMJBSliderEvents_SinkHelper) this.m_aEventSinkHelpers[i];

@@ -59,7 +59,7 @@ namespace AlraVan
             {
                 // Taken before the loop; it also tells, after removal, whether this was the last
                 // helper.
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DMMJBTextBtnEvents_SinkHelper helper = (_DMMJBTextBtnEvents_SinkHelper) this.m_aEventSinkHelpers[i];

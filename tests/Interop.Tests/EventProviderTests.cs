@@ -74,8 +74,30 @@ public class EventProviderTests
         label.LBClick -= click;
         label.DoubleClick -= doubleClick;
         Assert.Equal(new[] { 101, 103, 102 }, point.Unadvised);
+        label.DoubleClick -= doubleClick;
         label.LBClick += click;
         Assert.Equal(2, point.Found.Count);
+    }
+
+    [Fact]
+    public void RemoveWithNoHandlerAddedChangesNothing()
+    {
+        var point = new ConnectionPointDouble();
+        ((_DMMJBRadBtnEvents_Event)new _DMMJBRadBtnEvents_EventProvider(point)).LBClick -= id => id;
+        ((_DMMJBTextBtnEvents_Event)new _DMMJBTextBtnEvents_EventProvider(point)).LBClick -= id => id;
+        var push = (_DMMJBPushBtnEvents_Event)new _DMMJBPushBtnEvents_EventProvider(point);
+        push.LBClick -= id => id;
+        push.LBClickWithStateInfo -= (id, state) => id;
+        var label = (_DMMJBLabelEvents_Event)new _DMMJBLabelEvents_EventProvider(point);
+        label.LBClick -= id => id;
+        label.DoubleClick -= id => id;
+        var slider = (_DMMJBSliderEvents_Event)new _DMMJBSliderEvents_EventProvider(point);
+        slider.ClickLevel -= (id, level) => id;
+        slider.MouseDown -= (id, level) => id;
+        slider.MouseMove -= (id, level) => id;
+        slider.MouseUp -= (id, level) => id;
+        Assert.Empty(point.Found);
+        Assert.Empty(point.Unadvised);
     }
 
     [Fact]
