@@ -568,3 +568,168 @@ namespace AlraVan {
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate int _DMMJBLabelEvents_LBClickEventHandler(short nResID);
 }
+
+namespace AlraVan
+{
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// The radio group's click as a .NET event, advised through _DMMJBRadBtnEvents_EventProvider.
+    /// </summary>
+    [ComEventInterface(typeof(_DMMJBRadBtnEvents), typeof(_DMMJBRadBtnEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DMMJBRadBtnEvents_Event
+    {
+        event _DMMJBRadBtnEvents_LBClickEventHandler LBClick;
+    }
+
+    /// <summary>
+    /// The text button's click as a .NET event.
+    /// </summary>
+    [ComEventInterface(typeof(_DMMJBTextBtnEvents), typeof(_DMMJBTextBtnEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DMMJBTextBtnEvents_Event
+    {
+        event _DMMJBTextBtnEvents_LBClickEventHandler LBClick;
+    }
+
+    /// <summary>
+    /// The slider's four events as .NET events.
+    /// </summary>
+    [ComEventInterface(typeof(_DMMJBSliderEvents), typeof(_DMMJBSliderEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DMMJBSliderEvents_Event
+    {
+        event _DMMJBSliderEvents_MouseMoveEventHandler MouseMove;
+        event _DMMJBSliderEvents_MouseUpEventHandler MouseUp;
+        event _DMMJBSliderEvents_MouseDownEventHandler MouseDown;
+        event _DMMJBSliderEvents_ClickLevelEventHandler ClickLevel;
+    }
+
+    /// <summary>
+    /// The push button's two click events as .NET events.
+    /// </summary>
+    [ComEventInterface(typeof(_DMMJBPushBtnEvents), typeof(_DMMJBPushBtnEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DMMJBPushBtnEvents_Event
+    {
+        event _DMMJBPushBtnEvents_LBClickWithStateInfoEventHandler LBClickWithStateInfo;
+        event _DMMJBPushBtnEvents_LBClickEventHandler LBClick;
+    }
+
+    /// <summary>
+    /// The label's click and double click as .NET events.
+    /// </summary>
+    [ComEventInterface(typeof(_DMMJBLabelEvents), typeof(_DMMJBLabelEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface _DMMJBLabelEvents_Event
+    {
+        event _DMMJBLabelEvents_LBClickEventHandler LBClick;
+        event _DMMJBLabelEvents_DoubleClickEventHandler DoubleClick;
+    }
+
+    /// <summary>
+    /// Coclass interfaces: the default dispatch interface with the events, so that new creates the
+    /// coclass named in CoClass.
+    /// </summary>
+    [ComImport]
+    [Guid("6B58B5DE-7405-11D2-8F58-00E02916007D")]
+    [CoClass(typeof(QUABEVORadBtnClass))]
+    public interface QUABEVORadBtn : _DMMJBRadBtn, _DMMJBRadBtnEvents_Event
+    {
+    }
+
+    [ComImport]
+    [Guid("23AA6EBA-86AA-11D2-8F58-00E02916007D")]
+    [CoClass(typeof(QUABEVOSliderClass))]
+    public interface QUABEVOSlider : _DMMJBSlider, _DMMJBSliderEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// Dispatch interface of the push button; the DispIds are those that PushButtonHost carries.
+    /// </summary>
+    [ComImport]
+    [Guid("6B58B5DA-7405-11D2-8F58-00E02916007D")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType((short)4112)]
+    public interface _DMMJBPushBtn
+    {
+        [DispId(1)]
+        stdole.StdPicture DefaultPicture { get; set; }
+        [DispId(2)]
+        stdole.StdPicture PushedPicture { get; set; }
+        [DispId(3)]
+        stdole.StdPicture DisabledPicture { get; set; }
+        [DispId(4)]
+        int ResID { get; set; }
+        [DispId(5)]
+        short CheckBoxState { get; set; }
+        [DispId(6)]
+        stdole.StdPicture SelectedPicture { get; set; }
+        [DispId(7)]
+        string ToolTipText { get; set; }
+        [DispId(8)]
+        bool IsCheckBox { get; set; }
+        [DispId(9)]
+        bool Toggle { get; set; }
+        [DispId(10)]
+        short ToggleState { get; set; }
+    }
+
+    /// <summary>
+    /// Dispatch interface of the text button; the DispIds are those that AxQUABEVOTextBtn carries,
+    /// and colours are OLE colour values.
+    /// </summary>
+    [ComImport]
+    [Guid("C3DB19A4-D5A2-11D2-8F58-00E02916007D")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType((short)4112)]
+    public interface _DMMJBTextBtn
+    {
+        [DispId(1)]
+        int ResID { get; set; }
+        [DispId(-517)]
+        string Text { get; set; }
+        [DispId(2)]
+        stdole.StdFont TextFont { get; set; }
+        [DispId(3)]
+        uint Color { get; set; }
+        [DispId(4)]
+        string ToolTipText { get; set; }
+        [DispId(5)]
+        decimal FontSize { get; set; }
+        [DispId(6)]
+        string Typeface { get; set; }
+        [DispId(7)]
+        bool FontWeight { get; set; }
+        [DispId(8)]
+        bool FontItalics { get; set; }
+        [DispId(9)]
+        uint HighLightColor { get; set; }
+        [DispId(10)]
+        uint PushedColor { get; set; }
+        [DispId(-501)]
+        uint BackColor { get; set; }
+        [DispId(11)]
+        short AccelPos { get; set; }
+        [DispId(12)]
+        short CXSize { get; set; }
+    }
+
+    /// <summary>
+    /// Dispatch interface of the label; AxQUABEVOLabel calls none of its members.
+    /// </summary>
+    [ComImport]
+    [Guid("6B58B5E2-7405-11D2-8F58-00E02916007D")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType((short)4112)]
+    public interface _DMMJBLabel
+    {
+    }
+}
