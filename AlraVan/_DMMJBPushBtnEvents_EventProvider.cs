@@ -22,11 +22,11 @@ namespace AlraVan
         {
             UCOMIConnectionPoint pPoint = null;
             // Interface id of the push button event interface to look up.
-            Guid uuid = new Guid(new byte[] { 0xdb, 0xb5, 0x58, 0x6b, 5, 0x74, 210, 0x11, 0x8f, 0x58, 0, 0xe0, 0x29, 0x16, 0, 0x7d });
+            Guid uuid = typeof(_DMMJBPushBtnEvents).GUID;
             // Throws if the container has no such connection point, leaving the provider
             // uninitialized.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) pPoint;
+            this.m_ConnectionPoint = pPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 

@@ -25,9 +25,9 @@ namespace AlraVan
             UCOMIConnectionPoint pPoint = null;
             // Interface id of the event interface whose connection point this provider subscribes
             // to.
-            Guid uuid = new Guid(new byte[] { 0xdf, 0xb5, 0x58, 0x6b, 5, 0x74, 210, 0x11, 0x8f, 0x58, 0, 0xe0, 0x29, 0x16, 0, 0x7d });
+            Guid uuid = typeof(_DMMJBRadBtnEvents).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) pPoint;
+            this.m_ConnectionPoint = pPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 

@@ -23,11 +23,11 @@ namespace AlraVan
         {
             UCOMIConnectionPoint pPoint = null;
             // Interface id of the slider event interface to look up.
-            Guid uuid = new Guid(new byte[] { 0xbb, 110, 170, 0x23, 170, 0x86, 210, 0x11, 0x8f, 0x58, 0, 0xe0, 0x29, 0x16, 0, 0x7d });
+            Guid uuid = typeof(_DMMJBSliderEvents).GUID;
             // Throws if the container lacks this connection point; m_ConnectionPoint is then still
             // null and the next add retries.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) pPoint;
+            this.m_ConnectionPoint = pPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 

@@ -19,11 +19,11 @@ namespace AlraVan
         private void Init()
         {
             UCOMIConnectionPoint pPoint = null;
-            Guid uuid = new Guid(new byte[] { 0xa5, 0x19, 0xdb, 0xc3, 0xa2, 0xd5, 210, 0x11, 0x8f, 0x58, 0, 0xe0, 0x29, 0x16, 0, 0x7d });
+            Guid uuid = typeof(_DMMJBTextBtnEvents).GUID;
             // If the container has no such connection point the call throws, and m_ConnectionPoint
             // stays null.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) pPoint;
+            this.m_ConnectionPoint = pPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 

@@ -12,33 +12,14 @@ namespace SyvoTra
         private UCOMIConnectionPoint m_ConnectionPoint;
         private void Init()
         {
-            UCOMIConnectionPoint tmp;
-            Guid g;
-            // Interface ID of the event interface, given in Guid byte order. It must match
-            // exactly, or no connection point is found.
-            g = new Guid(new byte[] {
-                                        0xb8,
-                                        0xfa,
-                                        0x4c,
-                                        0xcd,
-                                        0xb6,
-                                        0x40,
-                                        0xd4,
-                                        0x11,
-                                        0x90,
-                                        0xf7,
-                                        0x00,
-                                        0x50,
-                                        0xda,
-                                        0xd8,
-                                        0x89,
-                                        0xb1
-                                    } );
-
+            UCOMIConnectionPoint pPoint;
+            // Interface ID of the event interface. It must match exactly, or no connection point
+            // is found.
+            Guid uuid = typeof(_DQuabevoVersionEvents).GUID;
 
             // FindConnectionPoint throws a COMException if the container has no point for this ID.
-            m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+            m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pPoint);
+            m_ConnectionPoint = pPoint;
 
             // The sink list is created only after the connection point lookup succeeds.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
