@@ -2,15 +2,14 @@ namespace AlraVan {
     
     
     /// <summary>
-    /// Creatable COM control class for a radio button group. TypeLibType 34 combines the creatable
-    /// flag (2) and the control flag (32). ClassInterfaceType.None means no class interface is
-    /// generated, so callers reach the members only through the listed interfaces. The source
-    /// interface string is a list of names separated by nulls and ended by a double null, so keep
-    /// the trailing "\0\0" when renaming or adding an event interface.
+    /// Creatable COM control class for a radio button group. ClassInterfaceType.None means no
+    /// class interface is generated, so callers reach the members only through the listed
+    /// interfaces. The source interface string is a list of names separated by nulls and ended by
+    /// a double null, so keep the trailing "\0\0" when renaming or adding an event interface.
     /// </summary>
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("AlraVan._DMMJBRadBtnEvents\0\0")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(34)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("6B58B5E0-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public class QUABEVORadBtnClass : _DMMJBRadBtn, QUABEVORadBtn, _DMMJBRadBtnEvents_Event {
@@ -157,12 +156,12 @@ namespace AlraVan {
     }
     
     /// <summary>
-    /// Creatable slider control class (TypeLibType 34: creatable plus control). It raises its
-    /// events through _DMMJBSliderEvents, named in the double-null-terminated source list.
+    /// Creatable slider control class. It raises its events through _DMMJBSliderEvents, named in
+    /// the double-null-terminated source list.
     /// </summary>
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("AlraVan._DMMJBSliderEvents\0\0")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(34)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("23AA6EBC-86AA-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public class QUABEVOSliderClass : _DMMJBSlider, QUABEVOSlider, _DMMJBSliderEvents_Event {
@@ -218,7 +217,7 @@ namespace AlraVan {
     ///_DMMJBPushBtnEvents Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("6B58B5DB-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBPushBtnEvents {
@@ -257,7 +256,7 @@ namespace AlraVan {
     ///_DMMJBRadBtnEvents Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("6B58B5DF-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBRadBtnEvents {
@@ -281,7 +280,7 @@ namespace AlraVan {
     ///_DMMJBSliderEvents Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("23AA6EBB-86AA-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBSliderEvents {
@@ -347,7 +346,7 @@ namespace AlraVan {
     ///_DMMJBTextBtnEvents Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("C3DB19A5-D5A2-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBTextBtnEvents {
@@ -371,7 +370,7 @@ namespace AlraVan {
     ///_DMMJBRadBtn Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("6B58B5DE-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBRadBtn {
@@ -395,9 +394,9 @@ namespace AlraVan {
         void set_Bottom(short nCurrBtn, int p1);
         
         /// <summary>
-        /// Dispatch-only interface for the radio button group. TypeLibType 4112 is dispatchable
-        /// (4096) plus hidden (16), so browsers of the type library hide it, but it stays callable.
-        /// PreserveSig keeps every signature exactly as declared.
+        /// Dispatch-only interface for the radio button group. It is hidden, so browsers of the
+        /// type library hide it, but it stays callable. PreserveSig keeps every signature exactly
+        /// as declared.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(4)]
@@ -492,7 +491,7 @@ namespace AlraVan {
     ///_DMMJBSlider Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("23AA6EBA-86AA-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBSlider {
@@ -533,7 +532,7 @@ namespace AlraVan {
     ///_DMMJBLabelEvents Interface
     ///</summary>
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("6B58B5E3-7405-11D2-8F58-00E02916007D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DMMJBLabelEvents {
@@ -657,7 +656,7 @@ namespace AlraVan
     [ComImport]
     [Guid("6B58B5DA-7405-11D2-8F58-00E02916007D")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4112)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
     public interface _DMMJBPushBtn
     {
         [DispId(1)]
@@ -689,7 +688,7 @@ namespace AlraVan
     [ComImport]
     [Guid("C3DB19A4-D5A2-11D2-8F58-00E02916007D")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4112)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
     public interface _DMMJBTextBtn
     {
         [DispId(1)]
@@ -728,7 +727,7 @@ namespace AlraVan
     [ComImport]
     [Guid("6B58B5E2-7405-11D2-8F58-00E02916007D")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4112)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
     public interface _DMMJBLabel
     {
     }

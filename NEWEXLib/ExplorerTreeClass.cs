@@ -3,13 +3,13 @@ namespace NEWEXLib {
     
     /// <summary>
     /// The runtime creates this coclass from its GUID, and the COM object supplies the extern
-    /// method bodies. 34 is 0x20 | 0x2: control and creatable. ClassInterfaceType.None adds no
-    /// class interface beyond the listed ones. The source string lists the event interfaces, each
-    /// ended by a null, and a second null ends the list.
+    /// method bodies. ClassInterfaceType.None adds no class interface beyond the listed ones. The
+    /// source string lists the event interfaces, each ended by a null, and a second null ends the
+    /// list.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("05B9F8C7-05D2-11D1-A081-444553540000")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(34)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("NEWEXLib._DExplorerTreeEvents\0\0")]
     public class ExplorerTreeClass : _DExplorerTree, ExplorerTree, _DExplorerTreeEvents_Event {

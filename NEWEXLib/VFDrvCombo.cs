@@ -4,7 +4,7 @@ namespace NEWEXLib {
     /// <summary>
     /// The drive combo's events as .NET events; the files declare none of them.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public interface _DVFDrvComboEvents_Event {
     }

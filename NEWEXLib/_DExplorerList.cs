@@ -3,12 +3,11 @@ namespace NEWEXLib {
     
     /// <summary>
     /// Callers bind by DispId through IDispatch, so the GUID and each DispId must match the
-    /// control's type library, while member order does not matter. 4112 is 0x1000 | 0x10:
-    /// dispatchable and hidden.
+    /// control's type library, while member order does not matter.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("05B9F8C9-05D2-11D1-A081-444553540000")]
     public interface _DExplorerList
     {

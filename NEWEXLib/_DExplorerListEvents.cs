@@ -39,13 +39,13 @@ namespace NEWEXLib {
     public delegate void _DExplorerListEvents_DirRenamedEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Oldname, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Newname, int Data);
     
     /// <summary>
-    /// Dispatch interface for the list's events. 4096 is 0x1000, dispatchable only; unlike
-    /// _DExplorerList it is not hidden. Events arrive through IDispatch::Invoke, so the DispId, not
-    /// the position, decides which method runs.
+    /// Dispatch interface for the list's events; unlike _DExplorerList it is not hidden. Events
+    /// arrive through IDispatch::Invoke, so the DispId, not the position, decides which method
+    /// runs.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("05B9F8CA-05D2-11D1-A081-444553540000")]
     public interface _DExplorerListEvents
     {

@@ -3,12 +3,11 @@ namespace NEWEXLib {
     
     /// <summary>
     /// Calls bind by DispId through IDispatch, so the GUID and the DispIds 11, 12, 13 and -552 must
-    /// match the control. They must also match ExplorerTreeClass, which repeats them. 4112 marks
-    /// the interface dispatchable and hidden.
+    /// match the control. They must also match ExplorerTreeClass, which repeats them.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("05B9F8C5-05D2-11D1-A081-444553540000")]
     public interface _DExplorerTree
     {

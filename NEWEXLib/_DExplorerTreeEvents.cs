@@ -30,12 +30,11 @@ namespace NEWEXLib {
     
     /// <summary>
     /// ExplorerTreeClass names this interface in ComSourceInterfaces. This GUID and these DispIds
-    /// therefore decide which handler runs when the tree raises an event. 4096 means dispatchable
-    /// without the hidden flag.
+    /// therefore decide which handler runs when the tree raises an event.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("05B9F8C6-05D2-11D1-A081-444553540000")]
     public interface _DExplorerTreeEvents
     {
@@ -71,7 +70,7 @@ namespace NEWEXLib {
     /// <summary>
     /// The tree's events as .NET events, one for each _DExplorerTreeEvents_... delegate.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public interface _DExplorerTreeEvents_Event {
         
