@@ -14,14 +14,12 @@ namespace AxAlraVan {
         public virtual int LBClickWithStateInfo(int resID, short state) {
             _DMMJBPushBtnEvents_LBClickWithStateInfoEvent e = new _DMMJBPushBtnEvents_LBClickWithStateInfoEvent(resID, state);
             // The host's result goes back unchanged to the control.
-            int l = parent.RaiseOnLBClickWithStateInfo(parent, e);
-            return l;
+            return parent.RaiseOnLBClickWithStateInfo(parent, e);
         }
 
         public virtual int LBClick(int resID) {
             _DMMJBPushBtnEvents_LBClickEvent e = new _DMMJBPushBtnEvents_LBClickEvent(resID);
-            int l = parent.RaiseOnLBClick(parent, e);
-            return l;
+            return parent.RaiseOnLBClick(parent, e);
         }
     }
     
@@ -38,8 +36,7 @@ namespace AxAlraVan {
         
         public virtual int LBClick(int resID) {
             _DMMJBRadBtnEvents_LBClickEvent e = new _DMMJBRadBtnEvents_LBClickEvent(resID);
-            int l = parent.RaiseOnLBClick(parent, e);
-            return l;
+            return parent.RaiseOnLBClick(parent, e);
         }
     }
 }

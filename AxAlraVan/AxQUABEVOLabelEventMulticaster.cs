@@ -14,14 +14,12 @@ namespace AxAlraVan
         public virtual int LBClick(short nResID) {
             _DMMJBLabelEvents_LBClickEvent e = new _DMMJBLabelEvents_LBClickEvent(nResID);
             // The wrapper is passed as sender, so handlers see it rather than this multicaster.
-            int l = parent.RaiseOnLBClick(parent, e);
-            return l;
+            return parent.RaiseOnLBClick(parent, e);
         }
 
         public virtual int DoubleClick(short nResID) {
             _DMMJBLabelEvents_DoubleClickEvent e = new _DMMJBLabelEvents_DoubleClickEvent(nResID);
-            int l = parent.RaiseOnDoubleClickEvent(parent, e);
-            return l;
+            return parent.RaiseOnDoubleClickEvent(parent, e);
         }
     }
 }

@@ -14,37 +14,25 @@ namespace AxAlraVan {
         }
 
         public virtual int MouseMove(short nResID, short nLevel) {
-            _DMMJBSliderEvents_MouseMoveEvent e;
-            e = new _DMMJBSliderEvents_MouseMoveEvent(nResID, nLevel);
-            int l;
+            _DMMJBSliderEvents_MouseMoveEvent e = new _DMMJBSliderEvents_MouseMoveEvent(nResID, nLevel);
             // The wrapper, not the control, is passed as sender, so handlers see the Windows Forms
             // object.
-            l = this.parent.RaiseOnMouseMoveEvent(this.parent, e);
-            return l;
+            return this.parent.RaiseOnMouseMoveEvent(this.parent, e);
         }
 
         public virtual int MouseUp(short nResID, short nLevel) {
-            _DMMJBSliderEvents_MouseUpEvent e;
-            e = new _DMMJBSliderEvents_MouseUpEvent(nResID, nLevel);
-            int l;
-            l = this.parent.RaiseOnMouseUpEvent(this.parent, e);
-            return l;
+            _DMMJBSliderEvents_MouseUpEvent e = new _DMMJBSliderEvents_MouseUpEvent(nResID, nLevel);
+            return this.parent.RaiseOnMouseUpEvent(this.parent, e);
         }
 
         public virtual int MouseDown(short nResID, short nLevel) {
-            _DMMJBSliderEvents_MouseDownEvent e;
-            e = new _DMMJBSliderEvents_MouseDownEvent(nResID, nLevel);
-            int l;
-            l = this.parent.RaiseOnMouseDownEvent(this.parent, e);
-            return l;
+            _DMMJBSliderEvents_MouseDownEvent e = new _DMMJBSliderEvents_MouseDownEvent(nResID, nLevel);
+            return this.parent.RaiseOnMouseDownEvent(this.parent, e);
         }
 
         public virtual int ClickLevel(short nResID, short level) {
-            _DMMJBSliderEvents_ClickLevelEvent e;
-            e = new _DMMJBSliderEvents_ClickLevelEvent(nResID, level);
-            int l;
-            l = this.parent.RaiseOnClickLevel(this.parent, e);
-            return l;
+            _DMMJBSliderEvents_ClickLevelEvent e = new _DMMJBSliderEvents_ClickLevelEvent(nResID, level);
+            return this.parent.RaiseOnClickLevel(this.parent, e);
         }
     }
 }

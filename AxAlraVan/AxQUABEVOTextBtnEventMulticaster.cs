@@ -13,11 +13,8 @@ namespace AxAlraVan {
         }
 
         public virtual int LBClick(short resID) {
-            _DMMJBTextBtnEvents_LBClickEvent e;
-            e = new _DMMJBTextBtnEvents_LBClickEvent(resID);
-            int l;
-            l = this.parent.RaiseOnLBClick(this.parent, e);
-            return l;
+            _DMMJBTextBtnEvents_LBClickEvent e = new _DMMJBTextBtnEvents_LBClickEvent(resID);
+            return this.parent.RaiseOnLBClick(this.parent, e);
         }
     }
 }
