@@ -87,7 +87,7 @@ namespace AxAlraVan
         /// <summary>
         /// Holds the combined LBClick handlers. It is null when no handler is subscribed.
         /// </summary>
-        private _DMMJBTextBtnEvents_LBClickEventHandler k;
+        private _DMMJBTextBtnEvents_LBClickEventHandler lbClickHandlers;
         
         /// <summary>
         /// AxQUABEVOTextBtn Constructor
@@ -160,7 +160,7 @@ namespace AxAlraVan
                 // The control hands back an OLE IFont, which is converted to a System.Drawing.Font
                 // for callers. The getter throws before the control is created, unlike Text and
                 // BackColor.
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(ocx.TextFont)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(ocx.TextFont);
             }
             set {
                 if ((ocx == null)) {
@@ -408,18 +408,18 @@ namespace AxAlraVan
         
         public event _DMMJBTextBtnEvents_LBClickEventHandler LBClick {
             // Synchronized makes add and remove lock on this instance, so concurrent subscriptions
-            // cannot lose a handler when they rebuild k.
+            // cannot lose a handler when they rebuild lbClickHandlers.
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             add {
-                // Delegate.Combine with a null k just returns value, so the first subscriber needs
-                // no special case.
-                k = ((_DMMJBTextBtnEvents_LBClickEventHandler)(System.Delegate.Combine(k, value)));
+                // Delegate.Combine with a null lbClickHandlers just returns value, so the first
+                // subscriber needs no special case.
+                lbClickHandlers = ((_DMMJBTextBtnEvents_LBClickEventHandler)(System.Delegate.Combine(lbClickHandlers, value)));
             }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             remove {
-                // Removing a handler that was never added leaves k unchanged. Removing the last
-                // one sets k to null, which RaiseOnLBClick checks for.
-                k = ((_DMMJBTextBtnEvents_LBClickEventHandler)(System.Delegate.Remove(k, value)));
+                // Removing a handler that was never added leaves lbClickHandlers unchanged. Removing
+                // the last one sets lbClickHandlers to null, which RaiseOnLBClick checks for.
+                lbClickHandlers = ((_DMMJBTextBtnEvents_LBClickEventHandler)(System.Delegate.Remove(lbClickHandlers, value)));
             }
         }
         
@@ -468,8 +468,8 @@ namespace AxAlraVan
         /// only the last handler's return value reaches the caller.
         /// </summary>
         internal int RaiseOnLBClick(object sender, _DMMJBTextBtnEvents_LBClickEvent e) {
-            if ((k != null)) {
-                return k(sender, e);
+            if ((lbClickHandlers != null)) {
+                return lbClickHandlers(sender, e);
             }
             return default(int);
         }

@@ -49,7 +49,7 @@ namespace AxAlraVan {
                 }
                 // The control returns an OLE picture, and AxHost converts it to a managed Image
                 // here.
-                return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.DefaultPicture)));
+                return GetPictureFromIPicture(this.ocx.DefaultPicture);
             }
             set {
                 if ((this.ocx == null)) {
@@ -68,7 +68,7 @@ namespace AxAlraVan {
                 if ((this.ocx == null)) {
                     throw new AxHost.InvalidActiveXStateException("PushedPicture", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.PushedPicture)));
+                return GetPictureFromIPicture(this.ocx.PushedPicture);
             }
             set {
                 if ((this.ocx == null)) {
@@ -86,7 +86,7 @@ namespace AxAlraVan {
                 if ((this.ocx == null)) {
                     throw new AxHost.InvalidActiveXStateException("DisabledPicture", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.DisabledPicture)));
+                return GetPictureFromIPicture(this.ocx.DisabledPicture);
             }
             set {
                 if ((this.ocx == null)) {
@@ -144,7 +144,7 @@ namespace AxAlraVan {
                 if ((this.ocx == null)) {
                     throw new AxHost.InvalidActiveXStateException("SelectedPicture", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.SelectedPicture)));
+                return GetPictureFromIPicture(this.ocx.SelectedPicture);
             }
             set {
                 if ((this.ocx == null)) {
