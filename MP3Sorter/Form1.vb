@@ -31,10 +31,9 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Item As Integer, DirIn As String, Defaultt As Boolean
+        Dim Item As Integer, DirIn As String
         Dim iTemp As Integer
 
-        Defaultt = True
         ' On a first run, or with the key missing, nothing is loaded and the controls keep their
         ' designer defaults.
         DirIn = GetSetting("MP3 Sorter", "Settings", "First Run", "")
@@ -74,7 +73,7 @@ Public Class Form1
                 RB_DO_MS.Checked = False
             End If
 
-            If RadioButton1.Checked = Defaultt Then iTemp = 1 Else iTemp = 2
+            If RadioButton1.Checked Then iTemp = 1 Else iTemp = 2
             If Val(GetSetting("MP3 Sorter", "Settings", "DIR Type", "")) = 1 Then
                 RadioButton1.Checked = True
                 RadioButton2.Checked = False
@@ -131,8 +130,6 @@ Public Class Form1
         Dim Mg As String
         Dim Response As MsgBoxResult
         Dim Uppercase As String
-        Dim Defaultt As Boolean
-        Defaultt = True
         ProgressBar1.Value = 0
         Ma = 0
         Mb = 0
@@ -181,7 +178,7 @@ Public Class Form1
         ComboBox2.Text = Dir_Out
 
 
-        If CheckBox1.Checked = Defaultt Then
+        If CheckBox1.Checked Then
             dirloop = 0
             Dim icount As Integer
             Dim FileAttr As Integer
@@ -223,19 +220,19 @@ Public Class Form1
                         Uppercase = UCase(FileName)
                         ' The extension test is case-insensitive through UCase. The first enabled
                         ' type that matches adds the file once.
-                        If CheckBox2.Checked = Defaultt And Uppercase.EndsWith(".MP3") Then
+                        If CheckBox2.Checked And Uppercase.EndsWith(".MP3") Then
                             ListBox1.Items.Add(Dir_In & FileName)
                             Ma = Ma + 1
-                        ElseIf CheckBox7.Checked = Defaultt And Uppercase.EndsWith(".WMA") Then
+                        ElseIf CheckBox7.Checked And Uppercase.EndsWith(".WMA") Then
                             ListBox1.Items.Add(Dir_In & FileName)
                             Ma = Ma + 1
-                        ElseIf CheckBox3.Checked = Defaultt And Uppercase.EndsWith(".WAV") Then
+                        ElseIf CheckBox3.Checked And Uppercase.EndsWith(".WAV") Then
                             ListBox1.Items.Add(Dir_In & FileName)
                             Ma = Ma + 1
-                        ElseIf CheckBox4.Checked = Defaultt And Uppercase.EndsWith(".AU") Then
+                        ElseIf CheckBox4.Checked And Uppercase.EndsWith(".AU") Then
                             ListBox1.Items.Add(Dir_In & FileName)
                             Ma = Ma + 1
-                        ElseIf CheckBox5.Checked = Defaultt And Uppercase.EndsWith(".OGG") Then
+                        ElseIf CheckBox5.Checked And Uppercase.EndsWith(".OGG") Then
                             ListBox1.Items.Add(Dir_In & FileName)
                             Ma = Ma + 1
                         End If
@@ -253,7 +250,7 @@ Public Class Form1
             ' be deleted.
             go()
 
-            If RadioButton7.Enabled = Defaultt And RadioButton7.Checked = Defaultt Then
+            If RadioButton7.Enabled And RadioButton7.Checked Then
                 ' Walks the queue backwards so the deepest folders go first and their parents can
                 ' become empty. Item 0, the input folder itself, is included.
                 For Item = ListBox2.Items.Count - 1 To 0 Step -1
@@ -278,19 +275,19 @@ Public Class Form1
             While FileName <> "" ' Start the loop.
                 If InStr(FileName, " - ") <> 0 Then
                     Uppercase = UCase(FileName)
-                    If CheckBox2.Checked = Defaultt And Uppercase.EndsWith(".MP3") Then
+                    If CheckBox2.Checked And Uppercase.EndsWith(".MP3") Then
                         ListBox1.Items.Add(Dir_In & FileName)
                         Ma = Ma + 1
-                    ElseIf CheckBox7.Checked = Defaultt And Uppercase.EndsWith(".WMA") Then
+                    ElseIf CheckBox7.Checked And Uppercase.EndsWith(".WMA") Then
                         ListBox1.Items.Add(Dir_In & FileName)
                         Ma = Ma + 1
-                    ElseIf CheckBox3.Checked = Defaultt And Uppercase.EndsWith(".WAV") Then
+                    ElseIf CheckBox3.Checked And Uppercase.EndsWith(".WAV") Then
                         ListBox1.Items.Add(Dir_In & FileName)
                         Ma = Ma + 1
-                    ElseIf CheckBox4.Checked = Defaultt And Uppercase.EndsWith(".AU") Then
+                    ElseIf CheckBox4.Checked And Uppercase.EndsWith(".AU") Then
                         ListBox1.Items.Add(Dir_In & FileName)
                         Ma = Ma + 1
-                    ElseIf CheckBox5.Checked = Defaultt And Uppercase.EndsWith(".OGG") Then
+                    ElseIf CheckBox5.Checked And Uppercase.EndsWith(".OGG") Then
                         ListBox1.Items.Add(Dir_In & FileName)
                         Ma = Ma + 1
                     End If
@@ -322,7 +319,6 @@ Public Class Form1
     ''' Sorts every full path in ListBox1 into Dir_Out, creating artist folders as needed.
     ''' </summary>
     Sub go()
-        Dim Defaultt As Boolean = True
         Dim Files As Single
         Dim Jump As Single, step1 As Single
         Dim SorceFile As String, DirChar As Single, JumpStr As String, FileAs As String, CurrentItem As String
@@ -372,7 +368,7 @@ Public Class Form1
             FileAs = CurrentItem.Remove(DirChar - 1, Len(CurrentItem) - DirChar + 1)
             'Sets the directory that the file should go intoo
             'By Artist > Title
-            If RadioButton1.Checked = Defaultt Then
+            If RadioButton1.Checked Then
                 ' Example: Dir_Out\M\Massive Attack\.
                 Dest = Dir_Out & JumpStr & "\" & FileAs & "\"
             Else
@@ -382,7 +378,7 @@ Public Class Form1
             If IO.Directory.Exists(Dest) = False Then MkDir(Dest)
 
             'The actual moving of the file
-            If System.IO.File.Exists(SorceFile) = Defaultt Then
+            If System.IO.File.Exists(SorceFile) Then
 
                 If Not System.IO.File.Exists(Dest & CurrentItem) Then
                     ' Destination paths of 249 characters or more are skipped without a message
@@ -390,7 +386,7 @@ Public Class Form1
                     If Len(Dest & CurrentItem) < 249 Then
                         ' RadioButton3 copies and RadioButton5 moves. The same pair decides what
                         ' happens to the source of a duplicate below.
-                        If RadioButton3.Checked = Defaultt Then
+                        If RadioButton3.Checked Then
                             System.IO.File.Copy(SorceFile, Dest & CurrentItem)
                         Else
                             System.IO.File.Move(SorceFile, Dest & CurrentItem)
@@ -400,11 +396,11 @@ Public Class Form1
                     ' Counted whichever duplicate option is chosen.
                     Mb = Mb + 1
                     ' RadioButton8 keeps the existing file, and in move mode drops the source.
-                    If RadioButton8.Checked = Defaultt Then
-                        If RadioButton5.Checked = Defaultt Then
+                    If RadioButton8.Checked Then
+                        If RadioButton5.Checked Then
                             System.IO.File.Delete(SorceFile)
                         End If
-                    ElseIf RadioButton4.Checked = Defaultt Then
+                    ElseIf RadioButton4.Checked Then
                         ' RadioButton4 parks duplicates in a shared _Have folder, flat with no
                         ' artist subfolders.
                         If Not IO.Directory.Exists(Dir_Out & "_Have\") Then
@@ -413,22 +409,22 @@ Public Class Form1
                         ' If _Have already holds the name, the source is deleted in move mode and
                         ' left alone in copy mode.
                         If System.IO.File.Exists(Dir_Out & "_Have\" & CurrentItem) Then
-                            If RadioButton5.Checked = Defaultt Then
+                            If RadioButton5.Checked Then
                                 System.IO.File.Delete(SorceFile)
                             End If
                         Else
-                            If RadioButton5.Checked = Defaultt Then
+                            If RadioButton5.Checked Then
                                 System.IO.File.Move(SorceFile, Dir_Out & "_Have\" & CurrentItem)
                             Else
                                 System.IO.File.Copy(SorceFile, Dir_Out & "_Have\" & CurrentItem)
                             End If
                         End If
-                    ElseIf RadioButton11.Checked = Defaultt Then
+                    ElseIf RadioButton11.Checked Then
                         Mc = Mc + 1
                         ' The existing file is removed first because File.Copy and File.Move
                         ' without overwrite fail when the target exists.
                         System.IO.File.Delete(Dest & CurrentItem)
-                        If RadioButton5.Checked = Defaultt Then
+                        If RadioButton5.Checked Then
                             System.IO.File.Move(SorceFile, Dest & CurrentItem)
                         Else
                             System.IO.File.Copy(SorceFile, Dest & CurrentItem)
@@ -452,7 +448,6 @@ Public Class Form1
     ''' and ends the program.
     ''' </summary>
     Private Sub Button3_End(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim Defaultt As Boolean = True
         Dim NewVal As String
         Dim ItemId As Integer, Counts As Integer
         Counts = ComboBox1.Items.Count
@@ -496,7 +491,7 @@ Public Class Form1
         End If
 
 
-        If RB_DO_MS.Checked = Defaultt Then
+        If RB_DO_MS.Checked Then
             ItemId = 1
         Else
             ItemId = 2
@@ -505,37 +500,37 @@ Public Class Form1
         ' back through Val, which ignores the space.
         SaveSetting("MP3 Sorter", "Settings", "DB Option", Str(ItemId))
 
-        If RadioButton1.Checked = Defaultt Then
+        If RadioButton1.Checked Then
             ItemId = 1
         Else
             ItemId = 2
         End If
         SaveSetting("MP3 Sorter", "Settings", "DIR Type", Str(ItemId))
 
-        If RadioButton8.Checked = Defaultt Then
+        If RadioButton8.Checked Then
             ItemId = 1
-        ElseIf RadioButton11.Checked = Defaultt Then
+        ElseIf RadioButton11.Checked Then
             ItemId = 2
-        ElseIf RadioButton4.Checked = Defaultt Then
+        ElseIf RadioButton4.Checked Then
             ItemId = 3
         End If
         SaveSetting("MP3 Sorter", "Settings", "Dup Files", Str(ItemId))
 
-        If CheckBox1.Checked = Defaultt Then
+        If CheckBox1.Checked Then
             NewVal = "True"
         Else
             NewVal = "False"
         End If
         SaveSetting("MP3 Sorter", "Settings", "Include Sub Dir", NewVal)
 
-        If RadioButton6.Checked = Defaultt Then
+        If RadioButton6.Checked Then
             ItemId = 1
         Else
             ItemId = 2
         End If
         SaveSetting("MP3 Sorter", "Settings", "Old Dir", Str(ItemId))
 
-        If RadioButton3.Checked = Defaultt Then
+        If RadioButton3.Checked Then
             ItemId = 1
         Else
             ItemId = 2
@@ -549,8 +544,7 @@ Public Class Form1
     ''' the other option re-enables them and selects RadioButton5 and RadioButton7.
     ''' </summary>
     Public Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_DO_SA.CheckedChanged
-        Dim Defaultt As Boolean = True
-        If RB_DO_SA.Checked = Defaultt Then
+        If RB_DO_SA.Checked Then
             GroupBox2.Enabled = False
             GroupBox5.Enabled = False
             RadioButton3.Checked = True
@@ -612,7 +606,6 @@ Public Class Form1
     End Sub
 
     Private Sub Btn_Run_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Run.Click
-        Dim Defaultt As Boolean = True
         Btn_Run.Enabled = False
 
         'Combobox
@@ -650,7 +643,7 @@ Public Class Form1
                     If IO.File.Exists(Path & Filename) = True Then
                         ' Existing destination files are skipped, never overwritten.
                         If Not System.IO.File.Exists(Dest & Filename) = True Then
-                            If RB_Copy.Checked = Defaultt Then
+                            If RB_Copy.Checked Then
                                 StatusBarPanel2.Text = "Coping: " & Filename
                                 System.IO.File.Copy(Path & Filename, Dest & Filename)
                             Else
