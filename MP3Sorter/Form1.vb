@@ -125,7 +125,7 @@ Public Class Form1
     Private Sub Button1_Run(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim FileName As String
         Dim Item As Integer
-        Dim dirloop As Integer, subdir As String, StillDirs As String, MsgText As String, Swt As Microsoft.VisualBasic.MsgBoxStyle
+        Dim dirloop As Integer, subdir As String, StillDirs As String, MsgText As String
         Dim MSubDir As Integer
         Dim Mg As String
         Dim Response As MsgBoxResult
@@ -143,11 +143,9 @@ Public Class Form1
         If Not Dir_Out.EndsWith("\") Then Dir_Out = Dir_Out & "\"
 
         If Directory.Exists(Dir_Out) = False Then
-            MsgText = "The Output Directory you specified does not exist." & Chr(13) & "Creat?"
-            ' 4 is Yes/No, 272 is 256 (second button default, so "No") plus 16 (critical icon).
-            Swt = 4 + 272
+            MsgText = "The Output Directory you specified does not exist." & vbCr & "Creat?"
             Dim Title As String = "Output Directory Error"
-            Response = MsgBox(MsgText, Swt, Title)
+            Response = MsgBox(MsgText, MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Critical, Title)
             If Response = MsgBoxResult.Yes Then
                 MkDir(Dir_Out)
             Else
@@ -343,7 +341,7 @@ Public Class Form1
             'Finds where the final backslash is and makes that the begin of the Filename
             If InStr(CurrentItem, "\") <> 0 Then
                 SorceFile = CurrentItem
-                While 1
+                While True
                     DirChar = InStr(CurrentItem, "\")
                     If DirChar = 0 Then
                         Exit While
