@@ -4,14 +4,15 @@ Option Explicit On
 Imports System.IO
 
 ''' <summary>
-''' Main form. Ma counts files queued for sorting, Mb counts targets that already existed, and Mc
-''' counts files overwritten. All three are reset at the start of each run.
+''' Main form. TotalFiles counts files queued for sorting, DuplicateFiles counts targets that
+''' already existed, and OverwrittenFiles counts files overwritten. All three are reset at the start
+''' of each run.
 ''' </summary>
 Public Class Form1
     Public Dir_In As String, Dir_Out As String
-    Public Ma As Integer
-    Public Mb As Integer
-    Public Mc As Integer
+    Public TotalFiles As Integer
+    Public DuplicateFiles As Integer
+    Public OverwrittenFiles As Integer
 
     Public Sub New()
         MyBase.New()
@@ -127,13 +128,13 @@ Public Class Form1
         Dim Item As Integer
         Dim dirloop As Integer, subdir As String, StillDirs As String, MsgText As String
         Dim MSubDir As Integer
-        Dim Mg As String
+        Dim Summary As String
         Dim Response As MsgBoxResult
         Dim Uppercase As String
         ProgressBar1.Value = 0
-        Ma = 0
-        Mb = 0
-        Mc = 0
+        TotalFiles = 0
+        DuplicateFiles = 0
+        OverwrittenFiles = 0
         ProgressBar1.Controls.Clear()
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
@@ -220,19 +221,19 @@ Public Class Form1
                         ' type that matches adds the file once.
                         If CheckBox2.Checked And Uppercase.EndsWith(".MP3") Then
                             ListBox1.Items.Add(Dir_In & FileName)
-                            Ma = Ma + 1
+                            TotalFiles = TotalFiles + 1
                         ElseIf CheckBox7.Checked And Uppercase.EndsWith(".WMA") Then
                             ListBox1.Items.Add(Dir_In & FileName)
-                            Ma = Ma + 1
+                            TotalFiles = TotalFiles + 1
                         ElseIf CheckBox3.Checked And Uppercase.EndsWith(".WAV") Then
                             ListBox1.Items.Add(Dir_In & FileName)
-                            Ma = Ma + 1
+                            TotalFiles = TotalFiles + 1
                         ElseIf CheckBox4.Checked And Uppercase.EndsWith(".AU") Then
                             ListBox1.Items.Add(Dir_In & FileName)
-                            Ma = Ma + 1
+                            TotalFiles = TotalFiles + 1
                         ElseIf CheckBox5.Checked And Uppercase.EndsWith(".OGG") Then
                             ListBox1.Items.Add(Dir_In & FileName)
-                            Ma = Ma + 1
+                            TotalFiles = TotalFiles + 1
                         End If
                     End If
                     FileName = Dir()   ' Get next entry.
@@ -275,19 +276,19 @@ Public Class Form1
                     Uppercase = UCase(FileName)
                     If CheckBox2.Checked And Uppercase.EndsWith(".MP3") Then
                         ListBox1.Items.Add(Dir_In & FileName)
-                        Ma = Ma + 1
+                        TotalFiles = TotalFiles + 1
                     ElseIf CheckBox7.Checked And Uppercase.EndsWith(".WMA") Then
                         ListBox1.Items.Add(Dir_In & FileName)
-                        Ma = Ma + 1
+                        TotalFiles = TotalFiles + 1
                     ElseIf CheckBox3.Checked And Uppercase.EndsWith(".WAV") Then
                         ListBox1.Items.Add(Dir_In & FileName)
-                        Ma = Ma + 1
+                        TotalFiles = TotalFiles + 1
                     ElseIf CheckBox4.Checked And Uppercase.EndsWith(".AU") Then
                         ListBox1.Items.Add(Dir_In & FileName)
-                        Ma = Ma + 1
+                        TotalFiles = TotalFiles + 1
                     ElseIf CheckBox5.Checked And Uppercase.EndsWith(".OGG") Then
                         ListBox1.Items.Add(Dir_In & FileName)
-                        Ma = Ma + 1
+                        TotalFiles = TotalFiles + 1
                     End If
 
                 End If
@@ -307,9 +308,9 @@ Public Class Form1
         ProgressBar1.Maximum = 100
         ProgressBar1.Value = 100
         ' Shows the overwrite count when anything was overwritten, otherwise the duplicate count.
-        If Mc <> 0 Then Mg = CStr(Ma) & " Total Files, " & CStr(Mc) & " Overwriten." _
-        Else Mg = CStr(Ma) & " Total Files, " & CStr(Mb) & " Duplicates."
-        MsgBox(Mg, MsgBoxStyle.OkOnly, "Successful")
+        If OverwrittenFiles <> 0 Then Summary = CStr(TotalFiles) & " Total Files, " & CStr(OverwrittenFiles) & " Overwriten." _
+        Else Summary = CStr(TotalFiles) & " Total Files, " & CStr(DuplicateFiles) & " Duplicates."
+        MsgBox(Summary, MsgBoxStyle.OkOnly, "Successful")
 
     End Sub
 
@@ -392,7 +393,7 @@ Public Class Form1
                     End If
                 Else    'If the file already exisits
                     ' Counted whichever duplicate option is chosen.
-                    Mb = Mb + 1
+                    DuplicateFiles = DuplicateFiles + 1
                     ' RadioButton8 keeps the existing file, and in move mode drops the source.
                     If RadioButton8.Checked Then
                         If RadioButton5.Checked Then
@@ -418,7 +419,7 @@ Public Class Form1
                             End If
                         End If
                     ElseIf RadioButton11.Checked Then
-                        Mc = Mc + 1
+                        OverwrittenFiles = OverwrittenFiles + 1
                         ' The existing file is removed first because File.Copy and File.Move
                         ' without overwrite fail when the target exists.
                         System.IO.File.Delete(Dest & CurrentItem)
