@@ -213,8 +213,8 @@ Public Class Form1
                 ' A folder path ending in "\" lists the files inside it.
                 FileName = Dir(Dir_In, vbNormal) ' Retrieve the first entry.
                 While FileName <> "" ' Start the loop.
-                    ' Only names containing " - " are taken, because go() needs it to find the
-                    ' artist.
+                    ' Only names containing " - " are taken, because SortFiles() needs it to find
+                    ' the artist.
                     If InStr(FileName, " - ") <> 0 Then
                         Uppercase = UCase(FileName)
                         ' The extension test is case-insensitive through UCase. The first enabled
@@ -247,7 +247,7 @@ Public Class Form1
 
             ' Files are sorted before empty folders are removed, so a folder emptied by moves can
             ' be deleted.
-            go()
+            SortFiles()
 
             If RadioButton7.Enabled And RadioButton7.Checked Then
                 ' Walks the queue backwards so the deepest folders go first and their parents can
@@ -300,7 +300,7 @@ Public Class Form1
                 Exit Sub
             End If
 
-            go()
+            SortFiles()
 
 
         End If
@@ -317,10 +317,10 @@ Public Class Form1
     ''' <summary>
     ''' Sorts every full path in ListBox1 into Dir_Out, creating artist folders as needed.
     ''' </summary>
-    Sub go()
+    Sub SortFiles()
         Dim Files As Single
-        Dim Jump As Single, step1 As Single
-        Dim SorceFile As String, DirChar As Single, JumpStr As String, FileAs As String, CurrentItem As String
+        Dim Jump As Single, Steps As Single
+        Dim SourceFile As String, Position As Single, Letter As String, Artist As String, CurrentItem As String
         Dim Dest As String
 
         'Setting the jump
@@ -328,12 +328,12 @@ Public Class Form1
         ' Halves the count until it is below 100, doubling Jump each time, so the bar advances
         ' once per Jump files. Example: 250 files gives 125, then 62.5, so Jump = 4 and Step = 100
         ' / 62.5 = 1.6, stored as 2.
-        step1 = ListBox1.Items.Count
-        Do While step1 >= 100
-            step1 = step1 / 2
+        Steps = ListBox1.Items.Count
+        Do While Steps >= 100
+            Steps = Steps / 2
             Jump = Jump * 2
         Loop
-        ProgressBar1.Step = 100 / step1
+        ProgressBar1.Step = 100 / Steps
 
         'Main Loop
         For Files = 0 To ListBox1.Items.Count - 1
@@ -341,43 +341,43 @@ Public Class Form1
 
             'Finds where the final backslash is and makes that the begin of the Filename
             If InStr(CurrentItem, "\") <> 0 Then
-                SorceFile = CurrentItem
+                SourceFile = CurrentItem
                 While True
-                    DirChar = InStr(CurrentItem, "\")
-                    If DirChar = 0 Then
+                    Position = InStr(CurrentItem, "\")
+                    If Position = 0 Then
                         Exit While
                     Else
-                        CurrentItem = CurrentItem.Remove(0, DirChar)
+                        CurrentItem = CurrentItem.Remove(0, Position)
                     End If
                 End While
             Else
-                SorceFile = Dir_In & CurrentItem
+                SourceFile = Dir_In & CurrentItem
             End If
 
             ' Takes the first character, upper-cased.
-            JumpStr = UCase(CurrentItem.Remove(1, Len(CurrentItem) - 1))
+            Letter = UCase(CurrentItem.Remove(1, Len(CurrentItem) - 1))
             ' After UCase only A-Z keep their letter. Digits, symbols and other characters are
             ' filed under "1".
-            If Not (Asc(JumpStr) > 64 And Asc(JumpStr) < 91) Or (Asc(JumpStr) > 96 And Asc(JumpStr) < 123) Then JumpStr = "1"
+            If Not (Asc(Letter) > 64 And Asc(Letter) < 91) Or (Asc(Letter) > 96 And Asc(Letter) < 123) Then Letter = "1"
             'Finds the identifing Catogory for the soure folder
-            DirChar = InStr(CurrentItem, " - ")
+            Position = InStr(CurrentItem, " - ")
             ' Keeps the text before the first " - ". Example: "Massive Attack - Teardrop.mp3" has
             ' " - " at 15, so Remove(14, ...) leaves "Massive Attack". Every name needs " - ",
             ' since the scan only queues such files.
-            FileAs = CurrentItem.Remove(DirChar - 1, Len(CurrentItem) - DirChar + 1)
+            Artist = CurrentItem.Remove(Position - 1, Len(CurrentItem) - Position + 1)
             'Sets the directory that the file should go intoo
             'By Artist > Title
             If RadioButton1.Checked Then
                 ' Example: Dir_Out\M\Massive Attack\.
-                Dest = Dir_Out & JumpStr & "\" & FileAs & "\"
+                Dest = Dir_Out & Letter & "\" & Artist & "\"
             Else
-                Dest = Dir_Out & FileAs & "\"
+                Dest = Dir_Out & Artist & "\"
             End If
             'If the directory doesn't exist it will creat it
             If IO.Directory.Exists(Dest) = False Then MkDir(Dest)
 
             'The actual moving of the file
-            If System.IO.File.Exists(SorceFile) Then
+            If System.IO.File.Exists(SourceFile) Then
 
                 If Not System.IO.File.Exists(Dest & CurrentItem) Then
                     ' Destination paths of 249 characters or more are skipped without a message
@@ -386,9 +386,9 @@ Public Class Form1
                         ' RadioButton3 copies and RadioButton5 moves. The same pair decides what
                         ' happens to the source of a duplicate below.
                         If RadioButton3.Checked Then
-                            System.IO.File.Copy(SorceFile, Dest & CurrentItem)
+                            System.IO.File.Copy(SourceFile, Dest & CurrentItem)
                         Else
-                            System.IO.File.Move(SorceFile, Dest & CurrentItem)
+                            System.IO.File.Move(SourceFile, Dest & CurrentItem)
                         End If
                     End If
                 Else    'If the file already exisits
@@ -397,7 +397,7 @@ Public Class Form1
                     ' RadioButton8 keeps the existing file, and in move mode drops the source.
                     If RadioButton8.Checked Then
                         If RadioButton5.Checked Then
-                            System.IO.File.Delete(SorceFile)
+                            System.IO.File.Delete(SourceFile)
                         End If
                     ElseIf RadioButton4.Checked Then
                         ' RadioButton4 parks duplicates in a shared _Have folder, flat with no
@@ -409,13 +409,13 @@ Public Class Form1
                         ' left alone in copy mode.
                         If System.IO.File.Exists(Dir_Out & "_Have\" & CurrentItem) Then
                             If RadioButton5.Checked Then
-                                System.IO.File.Delete(SorceFile)
+                                System.IO.File.Delete(SourceFile)
                             End If
                         Else
                             If RadioButton5.Checked Then
-                                System.IO.File.Move(SorceFile, Dir_Out & "_Have\" & CurrentItem)
+                                System.IO.File.Move(SourceFile, Dir_Out & "_Have\" & CurrentItem)
                             Else
-                                System.IO.File.Copy(SorceFile, Dir_Out & "_Have\" & CurrentItem)
+                                System.IO.File.Copy(SourceFile, Dir_Out & "_Have\" & CurrentItem)
                             End If
                         End If
                     ElseIf RadioButton11.Checked Then
@@ -424,18 +424,18 @@ Public Class Form1
                         ' without overwrite fail when the target exists.
                         System.IO.File.Delete(Dest & CurrentItem)
                         If RadioButton5.Checked Then
-                            System.IO.File.Move(SorceFile, Dest & CurrentItem)
+                            System.IO.File.Move(SourceFile, Dest & CurrentItem)
                         Else
-                            System.IO.File.Copy(SorceFile, Dest & CurrentItem)
+                            System.IO.File.Copy(SourceFile, Dest & CurrentItem)
                         End If
                     End If
 
                 End If
             End If
-            Dim JS As Single
-            JS = JS + 1
-            If JS = Jump Then
-                JS = 0
+            Dim FilesSinceStep As Single
+            FilesSinceStep = FilesSinceStep + 1
+            If FilesSinceStep = Jump Then
+                FilesSinceStep = 0
                 ProgressBar1.PerformStep()
                 ProgressBar1.Update()
             End If
