@@ -32,39 +32,39 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Item As Integer, DirIn As String
+        Dim Item As Integer, Setting As String
         Dim iTemp As Integer
 
         ' On a first run, or with the key missing, nothing is loaded and the controls keep their
         ' designer defaults.
-        DirIn = GetSetting("MP3 Sorter", "Settings", "First Run", "")
-        If DirIn = "" Or DirIn = "True" Then
+        Setting = GetSetting("MP3 Sorter", "Settings", "First Run", "")
+        If Setting = "" Or Setting = "True" Then
             SaveSetting("MP3 Sorter", "Settings", "First Run", "False")
             'Load Recent Directories
         Else
 
             For Item = 1 To 5
-                DirIn = GetSetting("MP3 Sorter", "Dir In", CStr(Item), "")
-                If Len(DirIn) <> 0 Then ComboBox1.Items.Add(DirIn)
+                Setting = GetSetting("MP3 Sorter", "Dir In", CStr(Item), "")
+                If Len(Setting) <> 0 Then ComboBox1.Items.Add(Setting)
             Next Item
 
             For Item = 1 To 5
-                DirIn = GetSetting("MP3 Sorter", "Dir Out", CStr(Item), "")
-                If Len(DirIn) <> 0 Then ComboBox2.Items.Add(DirIn)
+                Setting = GetSetting("MP3 Sorter", "Dir Out", CStr(Item), "")
+                If Len(Setting) <> 0 Then ComboBox2.Items.Add(Setting)
             Next Item
 
             For Item = 1 To 5
-                DirIn = GetSetting("MP3 Sorter", "PlFileIn", CStr(Item), "")
-                If Len(DirIn) <> 0 Then FileIn.Items.Add(DirIn)
+                Setting = GetSetting("MP3 Sorter", "PlFileIn", CStr(Item), "")
+                If Len(Setting) <> 0 Then FileIn.Items.Add(Setting)
             Next Item
             For Item = 1 To 5
-                DirIn = GetSetting("MP3 Sorter", "PLDest", CStr(Item), "")
-                If Len(DirIn) <> 0 Then CB_Dest.Items.Add(DirIn)
+                Setting = GetSetting("MP3 Sorter", "PLDest", CStr(Item), "")
+                If Len(Setting) <> 0 Then CB_Dest.Items.Add(Setting)
             Next Item
             'Load Settings:
             iTemp = Val(GetSetting("MP3 Sorter", "Settings", "DB Option", ""))
             ' DB Option must be applied before Old Dir and Old Files. Toggling RB_DO_SA runs
-            ' RadioButton10_CheckedChanged, which forces RadioButton3/5/6/7, so the later reads
+            ' RB_DO_SA_CheckedChanged, which forces RadioButton3/5/6/7, so the later reads
             ' must win.
             If iTemp = 1 Then
                 RB_DO_MS.Checked = True
@@ -542,7 +542,7 @@ Public Class Form1
     ''' Choosing RB_DO_SA disables both groups and forces RadioButton3 and RadioButton6. Choosing
     ''' the other option re-enables them and selects RadioButton5 and RadioButton7.
     ''' </summary>
-    Public Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_DO_SA.CheckedChanged
+    Public Sub RB_DO_SA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_DO_SA.CheckedChanged
         If RB_DO_SA.Checked Then
             GroupBox2.Enabled = False
             GroupBox5.Enabled = False
@@ -600,7 +600,7 @@ Public Class Form1
         RadioButton6.Checked = True
         RadioButton3.Checked = True
         RadioButton8.Checked = True
-        ' This also fires RadioButton10_CheckedChanged, which re-disables GroupBox2 and GroupBox5.
+        ' This also fires RB_DO_SA_CheckedChanged, which re-disables GroupBox2 and GroupBox5.
         RB_DO_SA.Checked = True
     End Sub
 
