@@ -21,18 +21,16 @@ namespace AlraVan
         public int m_dwCookie;
         public int LBClick(int a)
         {
-            int result;
             // With no handler attached, the click still returns 0 to the control rather than
             // failing, so the control can raise events before anything subscribes.
             if (this.m_LBClickDelegate != null)
             {
-                result = this.m_LBClickDelegate(a);
+                return this.m_LBClickDelegate(a);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         internal _DMMJBRadBtnEvents_SinkHelper()
@@ -53,16 +51,14 @@ namespace AlraVan
         /// </summary>
         public int LBClick(short a)
         {
-            int result;
             if (this.m_LBClickDelegate != null)
             {
-                result = this.m_LBClickDelegate(a);
+                return this.m_LBClickDelegate(a);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         internal _DMMJBTextBtnEvents_SinkHelper()
@@ -90,58 +86,50 @@ namespace AlraVan
         /// </summary>
         public int MouseMove(short a, short b)
         {
-            int result;
             if (this.m_MouseMoveDelegate != null)
             {
-                result = this.m_MouseMoveDelegate(a, b);
+                return this.m_MouseMoveDelegate(a, b);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         public int MouseUp(short a, short b)
         {
-            int result;
             if (this.m_MouseUpDelegate != null)
             {
-                result = this.m_MouseUpDelegate(a, b);
+                return this.m_MouseUpDelegate(a, b);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         public int MouseDown(short a, short b)
         {
-            int result;
             if (this.m_MouseDownDelegate != null)
             {
-                result = this.m_MouseDownDelegate(a, b);
+                return this.m_MouseDownDelegate(a, b);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         public int ClickLevel(short a, short b)
         {
-            int result;
             if (this.m_ClickLevelDelegate != null)
             {
-                result = this.m_ClickLevelDelegate(a, b);
+                return this.m_ClickLevelDelegate(a, b);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         internal _DMMJBSliderEvents_SinkHelper()
@@ -169,30 +157,26 @@ namespace AlraVan
         /// </summary>
         public int LBClickWithStateInfo(int a, short b)
         {
-            int result;
             if (this.m_LBClickWithStateInfoDelegate != null)
             {
-                result = this.m_LBClickWithStateInfoDelegate(a, b);
+                return this.m_LBClickWithStateInfoDelegate(a, b);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         public int LBClick(int a)
         {
-            int result;
             if (this.m_LBClickDelegate != null)
             {
-                result = this.m_LBClickDelegate(a);
+                return this.m_LBClickDelegate(a);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         internal _DMMJBPushBtnEvents_SinkHelper()
@@ -214,30 +198,26 @@ namespace AlraVan
         public int m_dwCookie;
         public int LBClick(short a)
         {
-            int result;
             if (this.m_LBClickDelegate != null)
             {
-                result = this.m_LBClickDelegate(a);
+                return this.m_LBClickDelegate(a);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         public int DoubleClick(short a)
         {
-            int result;
             if (this.m_DoubleClickDelegate != null)
             {
-                result = this.m_DoubleClickDelegate(a);
+                return this.m_DoubleClickDelegate(a);
             }
             else
             {
-                result = 0;
+                return 0;
             }
-            return result;
         }
 
         internal _DMMJBLabelEvents_SinkHelper()
